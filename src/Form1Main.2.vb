@@ -19,11 +19,12 @@ Partial Friend Class Form1Main
 	End Sub
 
 	''' <summary>
-	''' RadioButton107 to RadioButton114 are also handled by BB1_OWP_CheckedChanged, which writes
-	''' old_wp_type. Every change in this group runs both handlers, so new_wp_type and old_wp_type
-	''' get the same text and New_Cal_1 runs once per handler.
+	''' RadioButton107 to RadioButton114 (DH1_OWP) and RadioButton115 to RadioButton125 (GroupBox10)
+	''' are also handled by BB1_OWP_CheckedChanged, which writes old_wp_type. Every change in these
+	''' groups runs both handlers, so new_wp_type and old_wp_type get the same text and New_Cal_1
+	''' runs once per handler.
 	''' </summary>
-	Private Sub DH1_OWP_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButton107.CheckedChanged, RadioButton114.CheckedChanged, RadioButton113.CheckedChanged, RadioButton112.CheckedChanged, RadioButton111.CheckedChanged, RadioButton110.CheckedChanged, RadioButton109.CheckedChanged, RadioButton108.CheckedChanged
+	Private Sub DH1_OWP_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButton107.CheckedChanged, RadioButton114.CheckedChanged, RadioButton113.CheckedChanged, RadioButton112.CheckedChanged, RadioButton111.CheckedChanged, RadioButton110.CheckedChanged, RadioButton109.CheckedChanged, RadioButton108.CheckedChanged, RadioButton115.CheckedChanged, RadioButton116.CheckedChanged, RadioButton117.CheckedChanged, RadioButton118.CheckedChanged, RadioButton119.CheckedChanged, RadioButton120.CheckedChanged, RadioButton121.CheckedChanged, RadioButton122.CheckedChanged, RadioButton123.CheckedChanged, RadioButton124.CheckedChanged, RadioButton125.CheckedChanged
 		' CType throws InvalidCastException if a control that is not a RadioButton is ever wired
 		' to this handler.
 		Dim radiobox As RadioButton = CType(sender, RadioButton)
@@ -485,10 +486,9 @@ Partial Friend Class Form1Main
 	End Sub
 
 	''' <summary>
-	''' This handler has no Handles clause, so it runs only for buttons attached to it with
-	''' AddHandler.
+	''' Picks the new weapon type for the BB panel from the BB_NWP buttons.
 	''' </summary>
-	Private Sub BB_NWP_CheckedChanged(sender As System.Object, e As System.EventArgs)
+	Private Sub BB_NWP_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButton6.CheckedChanged, RadioButton7.CheckedChanged, RadioButton11.CheckedChanged, RadioButton12.CheckedChanged, RadioButton13.CheckedChanged, RadioButton14.CheckedChanged, RadioButton15.CheckedChanged, RadioButton16.CheckedChanged, RadioButton17.CheckedChanged, RadioButton18.CheckedChanged, RadioButton31.CheckedChanged
 		Dim radiobox As RadioButton = CType(sender, RadioButton)
 		If radiobox.Checked Then 'Only need to change once. - New weapon Type
 			new_wp_type = radiobox.Text
@@ -639,10 +639,10 @@ Partial Friend Class Form1Main
 	End Sub
 
 	''' <summary>
-	''' Shares RadioButton107 to RadioButton114 with DH1_OWP_CheckedChanged. Both handlers
-	''' recalculate and call update_Ori on every selection in that group.
+	''' Shares RadioButton107 to RadioButton125 (DH1_OWP and GroupBox10) with DH1_OWP_CheckedChanged.
+	''' Both handlers recalculate and call update_Ori on every selection in those groups.
 	''' </summary>
-	Private Sub BB1_OWP_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButton107.CheckedChanged, RadioButton114.CheckedChanged, RadioButton113.CheckedChanged, RadioButton112.CheckedChanged, RadioButton111.CheckedChanged, RadioButton110.CheckedChanged, RadioButton109.CheckedChanged, RadioButton108.CheckedChanged
+	Private Sub BB1_OWP_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButton107.CheckedChanged, RadioButton114.CheckedChanged, RadioButton113.CheckedChanged, RadioButton112.CheckedChanged, RadioButton111.CheckedChanged, RadioButton110.CheckedChanged, RadioButton109.CheckedChanged, RadioButton108.CheckedChanged, RadioButton115.CheckedChanged, RadioButton116.CheckedChanged, RadioButton117.CheckedChanged, RadioButton118.CheckedChanged, RadioButton119.CheckedChanged, RadioButton120.CheckedChanged, RadioButton121.CheckedChanged, RadioButton122.CheckedChanged, RadioButton123.CheckedChanged, RadioButton124.CheckedChanged, RadioButton125.CheckedChanged
 		Dim radiobox As RadioButton = CType(sender, RadioButton)
 		If radiobox.Checked Then 'Only need to change once. 
 			old_wp_type = radiobox.Text

@@ -320,7 +320,9 @@ Partial Friend Class Form1Main
             update_Ori()
         End If
     End Sub
-    Private Sub DH_NWP_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton75.CheckedChanged
+    Private Sub DH_NWP_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton75.CheckedChanged, _
+    RadioButton61.CheckedChanged, RadioButton62.CheckedChanged, RadioButton76.CheckedChanged, RadioButton77.CheckedChanged,
+    RadioButton78.CheckedChanged, RadioButton79.CheckedChanged, RadioButton80.CheckedChanged, RadioButton81.CheckedChanged
         Dim NWPindx As System.Windows.Forms.RadioButton = DirectCast(sender, System.Windows.Forms.RadioButton)
         If NWPindx.Checked = True Then
             new_wp_type = NWPindx.Text
@@ -343,7 +345,7 @@ Partial Friend Class Form1Main
         End If
         New_Cal_1()
     End Sub
-    Private Sub DH_DMG2_TextChanged(sender As Object, e As EventArgs)
+    Private Sub DH_DMG2_TextChanged(sender As Object, e As EventArgs) Handles DH_DMG2.TextChanged
         If IsNumeric(DH_DMG2.Text) Then
             old_dmg2_v = DH_DMG2.Text
         Else
@@ -389,7 +391,7 @@ Partial Friend Class Form1Main
         New_Cal_1()
     End Sub
 
-    Private Sub DH_N_DMG1_TextChanged(sender As Object, e As EventArgs)
+    Private Sub DH_N_DMG1_TextChanged(sender As Object, e As EventArgs) Handles DH_N_DMG1.TextChanged
         If IsNumeric(DH_N_DMG1.Text) Then
             new_dmg1_v = DH_N_DMG1.Text
         Else
@@ -398,7 +400,7 @@ Partial Friend Class Form1Main
         End If
         New_Cal_1()
     End Sub
-    Private Sub DH_N_DMG2_TextChanged(sender As Object, e As EventArgs)
+    Private Sub DH_N_DMG2_TextChanged(sender As Object, e As EventArgs) Handles DH_N_DMG2.TextChanged
         If IsNumeric(DH_N_DMG2.Text) Then
             new_dmg2_v = DH_N_DMG2.Text
         Else
@@ -407,7 +409,7 @@ Partial Friend Class Form1Main
         End If
         New_Cal_1()
     End Sub
-    Private Sub DH_N_APS_TextChanged(sender As Object, e As EventArgs)
+    Private Sub DH_N_APS_TextChanged(sender As Object, e As EventArgs) Handles DH_N_APS.TextChanged
         If IsNumeric(DH_N_APS.Text) Then
             new_aps_v = DH_N_APS.Text
         Else
@@ -416,7 +418,7 @@ Partial Friend Class Form1Main
         End If
         New_Cal_1()
     End Sub
-    Private Sub DH_N_CR_TextChanged(sender As Object, e As EventArgs)
+    Private Sub DH_N_CR_TextChanged(sender As Object, e As EventArgs) Handles DH_N_CR.TextChanged
         If IsNumeric(DH_N_CR.Text) Then
             new_cr_v = DH_N_CR.Text
         Else
@@ -425,7 +427,7 @@ Partial Friend Class Form1Main
         End If
         New_Cal_1()
     End Sub
-    Private Sub DH_N_CD_TextChanged(sender As Object, e As EventArgs)
+    Private Sub DH_N_CD_TextChanged(sender As Object, e As EventArgs) Handles DH_N_CD.TextChanged
         If IsNumeric(DH_N_CD.Text) Then
             new_cd_v = DH_N_CD.Text
         Else
@@ -434,7 +436,7 @@ Partial Friend Class Form1Main
         End If
         New_Cal_1()
     End Sub
-    Private Sub DH_N_ATT_TextChanged(sender As Object, e As EventArgs)
+    Private Sub DH_N_ATT_TextChanged(sender As Object, e As EventArgs) Handles DH_N_ATT.TextChanged
         If IsNumeric(DH_N_ATT.Text) Then
             new_att_v = DH_N_ATT.Text
         Else

@@ -370,7 +370,7 @@ Partial Public Class Form5DualWeapon
             If Form1Main.Ori_DPH.Text <> "" Then
                 Form1Main.PN_DPH.Text = Format(dph_new - dph_rough * cal_new_sk_odmg, "#.##")
             End If
-            Form1Main.PN_DPS.Text = Format(cal_new_dps - dps_after_eh, "#.##")
+            Form1Main.PN_DPS.Text = Format(dps_new - dps_after_eh, "#.##")
         Else
             Form1Main.PN_ATT.Text = Format(att_new - Form1Main.Ori_ATT_V, "#.##")
             Form1Main.PN_APS.Text = Format(aps_new - Form1Main.Ori_APS_V, "#.##")

@@ -1,0 +1,3 @@
+Public Class Form5_1Help
+
+End Class
