@@ -1,0 +1,139 @@
+Public Class MainWindowTests
+
+    Public Sub New()
+        StartMain()
+    End Sub
+
+    <Fact>
+    Public Sub OriginalStatsGiveDph()
+        EnterStats()
+        Assert.Equal("1666.67", Form1Main.Ori_DPH.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Bow to heavy crossbow with 箭术专精: the new type adds 50 crit damage, the old bow 15% skill
+    ''' damage to the skill-applied original. APS 2 / 1.5 × 1.2 = 1.6, DPH 1666.67 − 150 + 400.
+    ''' </summary>
+    <Fact>
+    Public Sub DemonHunterWeaponComparisonUsesBothWeaponTypes()
+        EnterStats()
+        Form1Main.DH_SK2.Checked = True
+        Form1Main.RadioButton8.Checked = True
+        Form1Main.RadioButton76.Checked = True
+        Form1Main.DH_DMG1.Text = "100"
+        Form1Main.DH_DMG2.Text = "200"
+        Form1Main.DH_APS.Text = "1.5"
+        Form1Main.DH_N_DMG1.Text = "300"
+        Form1Main.DH_N_DMG2.Text = "500"
+        Form1Main.DH_N_APS.Text = "1.2"
+        Assert.Equal("150", Form1Main.New_CD.Text)
+        Assert.Equal("1.6", Form1Main.New_APS.Text)
+        Assert.Equal("1916.67", Form1Main.EH_DPH.Text)
+        Assert.Equal("10733.33", Form1Main.New_DPS.Text)
+        Assert.Equal("-766.69", Form1Main.PN_DPS.Text)
+    End Sub
+
+    ''' <summary>
+    ''' 武器大师 gives crit chance to axes and skill damage to swords, so the crit figures show which
+    ''' weapon types the Barbarian's groups set.
+    ''' </summary>
+    <Fact>
+    Public Sub BarbarianWeaponGroupsSetTheTypesThatTheSkillReads()
+        Form1Main.Tab_Char_Select.SelectedIndex = 1
+        EnterStats()
+        Form1Main.BB_SK4.Checked = True
+        Form1Main.RadioButton45.Checked = True
+        Form1Main.RadioButton31.Checked = True
+        Assert.Equal("60", Form1Main.EH_CR.Text)
+        Assert.Equal("60", Form1Main.New_CR.Text)
+
+        Form1Main.Tab_BB_item.SelectedIndex = 1
+        Form1Main.RadioButton124.Checked = True
+        Assert.Equal("50", Form1Main.EH_CR.Text)
+        Assert.Equal("50", Form1Main.New_CR.Text)
+        Assert.Equal("1916.67", Form1Main.EH_DPH.Text)
+    End Sub
+
+    <Fact>
+    Public Sub WizardNonWeaponComparisonAddsAttackSpeedOnTheWeaponSpeed()
+        Form1Main.Tab_Char_Select.SelectedIndex = 4
+        Form1Main.Tab_WZ_Item.SelectedIndex = 1
+        EnterStats()
+        Assert.False(Form1Main.WZ1_N_AS.Enabled)
+        Form1Main.WZ1_APS.Text = "1.4"
+        Assert.True(Form1Main.WZ1_N_AS.Enabled)
+        Form1Main.WZ1_N_AS.Text = "9"
+        Form1Main.WZ1_N_CR.Text = "5"
+        Assert.Equal("2.13", Form1Main.New_APS.Text)
+        Assert.Equal("55", Form1Main.New_CR.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Skill mode fills the skill-applied column; manual input clears the ticked skills and takes the
+    ''' skill % typed in: DPH 10000 / (2 × 2 × 1.5 × 1.2) = 1388.89.
+    ''' </summary>
+    <Fact>
+    Public Sub SkillModeAndManualSkillInput()
+        Form1Main.Tab_Char_Select.SelectedIndex = 4
+        EnterStats()
+        Assert.True(Form1Main.menu_skill_hp.Checked)
+        Form1Main.WZ_SK1.Checked = True
+        Assert.Equal("15", Form1Main.EH_SK.Text)
+        Assert.Equal("1916.67", Form1Main.EH_DPH.Text)
+
+        Form1Main.menu_skill_hi.PerformClick()
+        Assert.False(Form1Main.menu_skill_hp.Checked)
+        Assert.False(Form1Main.WZ_SK1.Checked)
+        Form1Main.Ori_SK.Text = "20"
+        Assert.Equal("1388.89", Form1Main.Ori_DPH.Text)
+        Assert.Equal("1666.67", Form1Main.New_DPH.Text)
+    End Sub
+
+    ''' <summary>
+    ''' The settings dialog names a profile to load at start-up; the next start reads it, with the
+    ''' character tab and skill mode that the dialog saved.
+    ''' </summary>
+    <Fact>
+    Public Sub ProfileNamedInTheSettingsIsLoadedAtTheNextStart()
+        Dim profile As String = IO.Path.GetFullPath("mine.ini")
+        IO.File.WriteAllText(profile, " 原DPS= 10000" & vbLf & " 原主属性= 100" & vbLf & " 原技能加成= 20" & vbLf & " 原攻击次数/秒= 2" & vbLf &
+                             " 原暴击率= 50" & vbLf & " 原暴击伤害= 100" & vbLf & " ------------- " & vbLf & " 技能选择>手动输入= (true/false) True" & vbLf)
+        Form2Settings.Show()
+        Form2Settings.setting_cb_rdpath.Checked = True
+        Form2Settings.setting_rdpath.Text = profile
+        Form2Settings.setting_bb.Checked = True
+        Form2Settings.setting_confirm.PerformClick()
+
+        My.Forms.Form1Main = Nothing
+        Form1Main.Show()
+        Assert.Equal(1, Form1Main.Tab_Char_Select.SelectedIndex)
+        Assert.True(Form1Main.menu_skill_hi.Checked)
+        Assert.Equal("20", Form1Main.Ori_SK.Text)
+        Assert.Equal("1388.89", Form1Main.Ori_DPH.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TabChangeClearsTheItemBoxesButNotTheOriginalStats()
+        EnterStats()
+        Form1Main.DH_DMG1.Text = "100"
+        Form1Main.DH_N_CR.Text = "5"
+        Form1Main.Tab_DH_Item.SelectedIndex = 1
+        Assert.Equal("", Form1Main.DH_DMG1.Text)
+        Assert.Equal(0.0, Form1Main.old_dmg1_v)
+        Assert.Equal(0.0, Form1Main.new_cr_v)
+        Assert.Equal("10000", Form1Main.Ori_DPS.Text)
+        Assert.Equal("50", Form1Main.New_CR.Text)
+    End Sub
+
+    <Fact>
+    Public Sub NonNumericEntryEmptiesItsBox()
+        EnterStats()
+        Form1Main.Ori_ATT.Text = "abc"
+        Form1Main.DH_N_DMG2.Text = "x"
+        Assert.Equal("", Form1Main.Ori_ATT.Text)
+        Assert.Equal(0.0, Form1Main.Ori_ATT_V)
+        Assert.Equal("", Form1Main.DH_N_DMG2.Text)
+        Assert.Equal("3333.33", Form1Main.Ori_DPH.Text)
+    End Sub
+
+End Class
