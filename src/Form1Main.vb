@@ -25,6 +25,7 @@ Partial Friend Class Form1Main
             menu_skill_hp.Checked = True
         End If
         ClearSkillCheck(Me)
+        Ori_Skill_TextChanged(Ori_SK, e)
     End Sub
     Private Sub menu_skill_hp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menu_skill_hp.CheckedChanged
         If menu_skill_hp.Checked = True Then

@@ -103,10 +103,8 @@ Module Mod1Calculations
 
         '判断APS是否存在攻速加成，由于口袋被动能加攻速故按计算比例加入。
         '为啥这么算？wiki脑残，怎么可能用有加成的值/100%获出基础值？150→0.02 which?
-        Select Case Form1Main.Tab_DH_Item.SelectedIndex Or Form1Main.Tab_BB_item.SelectedIndex Or Form1Main.Tab_MK_Item.SelectedIndex Or Form1Main.Tab_WD_Item.SelectedIndex Or Form1Main.Tab_WZ_Item.SelectedIndex
-            ' The tab indices are combined with a bitwise Or, so Case 0 runs only when every item
-            ' tab is at index 0. A result other than 0 or 1 leaves cal_new_aps as it was from the
-            ' last call.
+        Select Case Choose(Form1Main.Tab_Char_Select.SelectedIndex + 1, Form1Main.Tab_DH_Item, Form1Main.Tab_BB_item, Form1Main.Tab_MK_Item, Form1Main.Tab_WD_Item, Form1Main.Tab_WZ_Item).SelectedIndex
+            ' The item tab of the class shown in Tab_Char_Select decides: 0 is 武器, 1 is 非武器.
             Case 0
                 If (Form1Main.old_aps_v <> 0) And (Form1Main.new_aps_v <> 0) Then
                     ' The original APS is scaled by the ratio of new to old weapon speed. Example:
@@ -304,7 +302,7 @@ Module Mod1Calculations
 
             '检查使用的武器类型
             '相同武器
-            Select Case Form1Main.Tab_DH_Item.SelectedIndex Or Form1Main.Tab_BB_item.SelectedIndex Or Form1Main.Tab_MK_Item.SelectedIndex Or Form1Main.Tab_WD_Item.SelectedIndex Or Form1Main.Tab_WZ_Item.SelectedIndex
+            Select Case Choose(Form1Main.Tab_Char_Select.SelectedIndex + 1, Form1Main.Tab_DH_Item, Form1Main.Tab_BB_item, Form1Main.Tab_MK_Item, Form1Main.Tab_WD_Item, Form1Main.Tab_WZ_Item).SelectedIndex
                 ' Both cases take the old weapon type, because these figures describe the current
                 ' gear. New_Cal_1 uses new_wp_type instead. Any other index leaves chk_wp_type as
                 ' Nothing, which matches no weapon case.
@@ -412,7 +410,7 @@ Module Mod1Calculations
 
             ' EH_DPH is read back from its text, so this DPS uses the DPH already rounded to two
             ' decimals. Example: 2000 × (1 + 1 × 0.5) × (1 + 100/100) × 2 = 12000.
-            dps_after_eh = Form1Main.EH_DPH.Text * (1 + (cal_new_sk_ocd / 100) * (cal_new_sk_ocr / 100)) * (1 + Form1Main.Ori_ATT.Text / 100) * Form1Main.Ori_APS.Text
+            dps_after_eh = Val(Form1Main.EH_DPH.Text) * (1 + (cal_new_sk_ocd / 100) * (cal_new_sk_ocr / 100)) * (1 + Form1Main.Ori_ATT.Text / 100) * Form1Main.Ori_APS.Text
             Form1Main.EH_DPS.Text = Format(dps_after_eh, "#.##")
 
             Form1Main.EH_ATT.Text = cal_new_sk_oatt
@@ -521,7 +519,7 @@ Module Mod1Calculations
             'DEX伤害，应用技能后--------------------
             OD_ex_dps_n = dph_rough * (1 + cal_new_sk_ocd / 100) * cal_new_sk_odmg * (1 + cal_new_sk_oatt / 100)
             hitx_n = Form7OtherData.x_sec * cal_new_sk_oaps * cal_new_sk_ocr / 100
-            OD_exp_dsp_n = OD_ex_dps_n * Int(hitx_n) + Int(Form7OtherData.x_sec * cal_new_sk_oaps - Int(hitx_n)) * Form1Main.EH_DPH.Text * (1 + cal_new_sk_oatt / 100)
+            OD_exp_dsp_n = OD_ex_dps_n * Int(hitx_n) + Int(Form7OtherData.x_sec * cal_new_sk_oaps - Int(hitx_n)) * Val(Form1Main.EH_DPH.Text) * (1 + cal_new_sk_oatt / 100)
         End If
 
         'DEX伤害，原始版本----------------------

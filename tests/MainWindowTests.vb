@@ -112,6 +112,61 @@ Public Class MainWindowTests
         Assert.Equal("1388.89", Form1Main.Ori_DPH.Text)
     End Sub
 
+    ''' <summary>
+    ''' The Demon Hunter panel left on 非武器 does not change the Barbarian's weapon rule: APS 2 / 1.4
+    ''' × 1.2, DPH 1666.67 − 400 + 700.
+    ''' </summary>
+    <Fact>
+    Public Sub WeaponRuleFollowsTheShownClassOnly()
+        Form1Main.Tab_DH_Item.SelectedIndex = 1
+        Form1Main.Tab_Char_Select.SelectedIndex = 1
+        EnterStats("30")
+        Form1Main.BB_DMG1.Text = "300"
+        Form1Main.BB_DMG2.Text = "500"
+        Form1Main.BB_APS.Text = "1.4"
+        Form1Main.BB_N_DMG1.Text = "600"
+        Form1Main.BB_N_DMG2.Text = "800"
+        Form1Main.BB_N_APS.Text = "1.2"
+        Assert.Equal("1.71", Form1Main.New_APS.Text)
+        Assert.Equal("10114.29", Form1Main.New_DPS.Text)
+    End Sub
+
+    <Fact>
+    Public Sub EmptyDpsBoxInSkillModeRaisesNothing()
+        EnterStats()
+        Form1Main.Ori_DPS.Text = ""
+        Assert.Equal("", Form1Main.EH_DPS.Text)
+        Form1Main.Ori_DPS.Text = "10000"
+        Assert.Equal("1666.67", Form1Main.Ori_DPH.Text)
+        Assert.Equal("10000.02", Form1Main.EH_DPS.Text) ' from the DPH rounded to 1666.67
+    End Sub
+
+    ''' <summary>
+    ''' Switching the skill mode after the stats recalculates under the new mode: manual input takes the
+    ''' 30% typed in, DPH 10000 / (2 × 2 × 1.5 × 1.3) = 1282.05, DPS (1282.05 + 300) × 1.3 × 1.5 × 2 × 2.
+    ''' </summary>
+    <Fact>
+    Public Sub SkillModeSwitchRecalculates()
+        Form1Main.Tab_Char_Select.SelectedIndex = 4
+        EnterStats("30")
+        Form1Main.WZ_DMG1.Text = "200"
+        Form1Main.WZ_DMG2.Text = "400"
+        Form1Main.WZ_APS.Text = "1.4"
+        Form1Main.WZ_N_DMG1.Text = "500"
+        Form1Main.WZ_N_DMG2.Text = "700"
+        Form1Main.WZ_N_APS.Text = "1.4"
+        Assert.Equal("1666.67", Form1Main.Ori_DPH.Text)
+        Assert.Equal("11800", Form1Main.New_DPS.Text)
+
+        Form1Main.menu_skill_hi.PerformClick()
+        Assert.Equal("1282.05", Form1Main.Ori_DPH.Text)
+        Assert.Equal("12340", Form1Main.New_DPS.Text)
+
+        Form1Main.menu_skill_hp.PerformClick()
+        Assert.Equal("1666.67", Form1Main.Ori_DPH.Text)
+        Assert.Equal("11800", Form1Main.New_DPS.Text)
+    End Sub
+
     <Fact>
     Public Sub TabChangeClearsTheItemBoxesButNotTheOriginalStats()
         EnterStats()
