@@ -51,9 +51,9 @@ Partial Friend Class Form1Main
         sfd.ShowDialog()
         setting_path = sfd.FileName
         If setting_path <> "" Then
-            ' Empty fields are written as 0 so that every value slot holds a number and the
-            ' positional parse on loading never meets an empty piece.
-            If Ori_DPS.Text <> "" Then f_Ori_DPS = Ori_DPS.Text Else f_Ori_DPS = 0
+            ' Empty fields, and DPS text that is not a number, are written as 0 so that every value
+            ' slot holds a number and the positional parse on loading never meets an empty piece.
+            If IsNumeric(Ori_DPS.Text) Then f_Ori_DPS = Ori_DPS.Text Else f_Ori_DPS = 0
             If Ori_ATT.Text <> "" Then f_Ori_ATT = Ori_ATT.Text Else f_Ori_ATT = 0
             If Ori_SK.Text <> "" Then f_Ori_Skill = Ori_SK.Text Else f_Ori_Skill = 0
             If Ori_APS.Text <> "" Then f_Ori_APS = Ori_APS.Text Else f_Ori_APS = 0
@@ -133,18 +133,19 @@ Partial Friend Class Form1Main
             Dim sr_s As StreamReader = New StreamReader("SysSetting.mo")
             Dim char_s As String = sr_s.ReadToEnd()
             sr_s.Close()
-            ' SysSetting.mo is split on "%" and only the odd pieces are read: 1 and 3 the flag and
-            ' folder for the dialogs, 5 and 7 the auto-load flag and profile path, 9 the
+            ' SysSetting.mo is split as in Form2Settings and only the odd pieces are read: 1 and 3
+            ' the flag and folder for the dialogs, 5 and 7 the auto-load flag and profile path, 9 the
             ' manual-skill flag, 11 the saved character name. A file with fewer than 12 pieces
             ' throws here.
-            setting_path_context = Split(char_s, "%")(3)
-            If CBool(Split(char_s, "%")(1)) = True Then
+            Dim sys_values() As String = System.Text.RegularExpressions.Regex.Split(char_s, "(?m)(?<=^[^%\r\n]*)=%|%(?=\r?$)")
+            setting_path_context = sys_values(3)
+            If CBool(sys_values(1)) = True Then
                 If setting_path_context <> Nothing Then 'Null string Diff.
                 End If
             End If
 
-            menu_skill_hi.Checked = CBool(Split(char_s, "%")(9))
-            Dim ch_saved_chartype As String = Split(char_s, "%")(11)
+            menu_skill_hi.Checked = CBool(sys_values(9))
+            Dim ch_saved_chartype As String = sys_values(11)
             Select Case ch_saved_chartype
                 Case "巫医" 'Witch Doctor
                     Tab_Char_Select.SelectTab(3)
@@ -163,8 +164,8 @@ Partial Friend Class Form1Main
             End If
 
             ' A profile loaded here overrides the skill choice restored from piece 9 just above.
-            Dim ch_saved_itemtype As String = Split(char_s, "%")(7)
-            If CBool(Split(char_s, "%")(5)) = True Then
+            Dim ch_saved_itemtype As String = sys_values(7)
+            If CBool(sys_values(5)) = True Then
                 If ch_saved_itemtype <> Nothing Then
                     Dim sr As StreamReader = New StreamReader(ch_saved_itemtype)
                     Dim chars As String = sr.ReadToEnd()

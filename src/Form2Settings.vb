@@ -77,25 +77,26 @@ Partial Public Class Form2Settings
             sys_setting.Close()
 
             ' Every value is wrapped in percent signs, so the values sit at odd indices 1, 3, 5,
-            ' 7, 9, 11. For example, "A=%True%" plus a newline and "Address=%x%" splits into "A=",
-            ' "True", newline plus "Address=", "x". A value containing "%" would shift every later
-            ' index.
-            setting_cb_path.Checked = Split(SysSetInFile, "%")(1)
-            setting_paths.Text = Split(SysSetInFile, "%")(3)
-            setting_cb_rdpath.Checked = Split(SysSetInFile, "%")(5)
-            setting_rdpath.Text = Split(SysSetInFile, "%")(7)
-            setting_hi.Checked = Split(SysSetInFile, "%")(9)
+            ' 7, 9, 11. For example, "A=%True%" plus a newline and "Address=%x%" splits into "A",
+            ' "True", newline plus "Address", "x". Only the "=%" after a label and the "%" that ends
+            ' a line split, so a path holding "%" stays whole.
+            Dim SysSetValues() As String = System.Text.RegularExpressions.Regex.Split(SysSetInFile, "(?m)(?<=^[^%\r\n]*)=%|%(?=\r?$)")
+            setting_cb_path.Checked = SysSetValues(1)
+            setting_paths.Text = SysSetValues(3)
+            setting_cb_rdpath.Checked = SysSetValues(5)
+            setting_rdpath.Text = SysSetValues(7)
+            setting_hi.Checked = SysSetValues(9)
 
             ' Setting setting_hi.Checked to False leaves both radio buttons unchecked, so
             ' setting_hp is checked explicitly.
-            If Split(SysSetInFile, "%")(9) = True Then
+            If SysSetValues(9) = True Then
             Else
                 setting_hp.Checked = True
             End If
 
             ' The class is stored as the radio button's display text, so changing a button's Text
             ' breaks matching with older files.
-            def_char = Split(SysSetInFile, "%")(11)
+            def_char = SysSetValues(11)
 
             Select Case def_char
                 Case "巫医" : setting_wd.Checked = True

@@ -277,7 +277,7 @@ Module Mod1Calculations
             Form1Main.PN_CD.Text = Format(cal_new_cd - Form1Main.Ori_CD_V, "#.##")
             Form1Main.PN_CR.Text = Format(cal_new_cr - Form1Main.Ori_CR_V, "#.##")
             If Form1Main.Ori_DPH.Text <> "" Then
-                Form1Main.PN_DPH.Text = Format(cal_new_dph - dph_rough, "#.##")
+                Form1Main.PN_DPH.Text = Format(cal_new_dph - dph_rough * cal_new_sk_dmg, "#.##")
             End If
 
             Form1Main.PN_DPS.Text = Format(cal_new_dps - Form1Main.Ori_DPS_V, "#.##")

@@ -30,4 +30,23 @@ Friend Module Harness
         Form1Main.Ori_SK.Text = skill
     End Sub
 
+    Private WithEvents DialogTimer As New Timer With {.Interval = 500}
+    Private dialog_answer As String
+
+    ''' <summary>Enters the file name in the next file dialog and confirms it, as a user does.</summary>
+    Friend Sub AnswerFileDialog(ByVal name As String)
+        dialog_answer = name
+        DialogTimer.Start()
+    End Sub
+
+    Private Sub DialogTimer_Tick(sender As Object, e As EventArgs) Handles DialogTimer.Tick
+        DialogTimer.Stop()
+        ' Mono's file dialog is a form of its own; its file-name box is the combo box at tab index 1.
+        Dim dialog As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+        For Each c As Control In dialog.Controls
+            If TypeOf c Is ComboBox AndAlso c.TabIndex = 1 Then c.Text = dialog_answer
+        Next
+        dialog.AcceptButton.PerformClick()
+    End Sub
+
 End Module

@@ -91,17 +91,20 @@ Public Class MainWindowTests
 
     ''' <summary>
     ''' The settings dialog names a profile to load at start-up; the next start reads it, with the
-    ''' character tab and skill mode that the dialog saved.
+    ''' character tab, skill mode and dialog folder (here holding "%") that the dialog saved.
     ''' </summary>
     <Fact>
     Public Sub ProfileNamedInTheSettingsIsLoadedAtTheNextStart()
         Dim profile As String = IO.Path.GetFullPath("mine.ini")
+        Dim folder As String = IO.Path.GetFullPath("100%")
         IO.File.WriteAllText(profile, " 原DPS= 10000" & vbLf & " 原主属性= 100" & vbLf & " 原技能加成= 20" & vbLf & " 原攻击次数/秒= 2" & vbLf &
                              " 原暴击率= 50" & vbLf & " 原暴击伤害= 100" & vbLf & " ------------- " & vbLf & " 技能选择>手动输入= (true/false) True" & vbLf)
         Form2Settings.Show()
         Form2Settings.setting_cb_rdpath.Checked = True
         Form2Settings.setting_rdpath.Text = profile
         Form2Settings.setting_bb.Checked = True
+        Form2Settings.setting_cb_path.Checked = True
+        Form2Settings.setting_paths.Text = folder
         Form2Settings.setting_confirm.PerformClick()
 
         My.Forms.Form1Main = Nothing
@@ -110,12 +113,33 @@ Public Class MainWindowTests
         Assert.True(Form1Main.menu_skill_hi.Checked)
         Assert.Equal("20", Form1Main.Ori_SK.Text)
         Assert.Equal("1388.89", Form1Main.Ori_DPH.Text)
+        Assert.Equal(folder, Form1Main.setting_path_context)
+        Form2Settings.Show()
+        Assert.Equal(folder, Form2Settings.setting_paths.Text)
+        Assert.Equal(profile, Form2Settings.setting_rdpath.Text)
     End Sub
 
     ''' <summary>
     ''' The Demon Hunter panel left on 非武器 does not change the Barbarian's weapon rule: APS 2 / 1.4
     ''' × 1.2, DPH 1666.67 − 400 + 700.
     ''' </summary>
+    ''' <summary>
+    ''' 保存设置 then 读取设置 brings the original stats back; DPS text that is not a number is saved as 0.
+    ''' </summary>
+    <Fact>
+    Public Sub SavedProfileReadsBack()
+        EnterStats()
+        Form1Main.Ori_DPS.Text = "abc"
+        Dim profile As String = IO.Path.GetFullPath("p.ini")
+        AnswerFileDialog(profile)
+        Form1Main.save_settings.PerformClick()
+        Form1Main.Ori_ATT.Text = ""
+        AnswerFileDialog(profile)
+        Form1Main.read_settings.PerformClick()
+        Assert.Equal("0", Form1Main.Ori_DPS.Text)
+        Assert.Equal("100", Form1Main.Ori_ATT.Text)
+    End Sub
+
     <Fact>
     Public Sub WeaponRuleFollowsTheShownClassOnly()
         Form1Main.Tab_DH_Item.SelectedIndex = 1
@@ -143,7 +167,8 @@ Public Class MainWindowTests
 
     ''' <summary>
     ''' Switching the skill mode after the stats recalculates under the new mode: manual input takes the
-    ''' 30% typed in, DPH 10000 / (2 × 2 × 1.5 × 1.3) = 1282.05, DPS (1282.05 + 300) × 1.3 × 1.5 × 2 × 2.
+    ''' 30% typed in, DPH 10000 / (2 × 2 × 1.5 × 1.3) = 1282.05, DPS (1282.05 + 300) × 1.3 × 1.5 × 2 × 2,
+    ''' and the DPH gains 300 × 1.3.
     ''' </summary>
     <Fact>
     Public Sub SkillModeSwitchRecalculates()
@@ -161,6 +186,7 @@ Public Class MainWindowTests
         Form1Main.menu_skill_hi.PerformClick()
         Assert.Equal("1282.05", Form1Main.Ori_DPH.Text)
         Assert.Equal("12340", Form1Main.New_DPS.Text)
+        Assert.Equal("390", Form1Main.PN_DPH.Text)
 
         Form1Main.menu_skill_hp.PerformClick()
         Assert.Equal("1666.67", Form1Main.Ori_DPH.Text)
