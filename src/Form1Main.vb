@@ -137,7 +137,7 @@ Partial Friend Class Form1Main
             ' the flag and folder for the dialogs, 5 and 7 the auto-load flag and profile path, 9 the
             ' manual-skill flag, 11 the saved character name. A file with fewer than 12 pieces
             ' throws here.
-            Dim sys_values() As String = System.Text.RegularExpressions.Regex.Split(char_s, "(?m)(?<=^[^%\r\n]*)=%|%(?=\r?$)")
+            Dim sys_values() As String = System.Text.RegularExpressions.Regex.Split(char_s, Form2Settings.SysSettingSplit)
             setting_path_context = sys_values(3)
             If CBool(sys_values(1)) = True Then
                 If setting_path_context <> Nothing Then 'Null string Diff.

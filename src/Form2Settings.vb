@@ -3,6 +3,11 @@ Partial Public Class Form2Settings
     Dim settings_final_save
     Private setting_char_type As String
     Public setting_rdpath_context As String
+    ''' <summary>
+    ''' Splits SysSetting.mo only at the "=%" after each label and the "%" that ends each line, for
+    ''' Form2_Load and Form1Main's start.
+    ''' </summary>
+    Friend Const SysSettingSplit As String = "(?m)(?<=^[^%\r\n]*)=%|%(?=\r?$)"
 
     Private Sub setting_cancel_Click(sender As System.Object, e As System.EventArgs) Handles setting_cancel.Click
         Me.Close()
@@ -80,7 +85,7 @@ Partial Public Class Form2Settings
             ' 7, 9, 11. For example, "A=%True%" plus a newline and "Address=%x%" splits into "A",
             ' "True", newline plus "Address", "x". Only the "=%" after a label and the "%" that ends
             ' a line split, so a path holding "%" stays whole.
-            Dim SysSetValues() As String = System.Text.RegularExpressions.Regex.Split(SysSetInFile, "(?m)(?<=^[^%\r\n]*)=%|%(?=\r?$)")
+            Dim SysSetValues() As String = System.Text.RegularExpressions.Regex.Split(SysSetInFile, SysSettingSplit)
             setting_cb_path.Checked = SysSetValues(1)
             setting_paths.Text = SysSetValues(3)
             setting_cb_rdpath.Checked = SysSetValues(5)
