@@ -73,12 +73,12 @@ Module Mod1Calculations
             ' Base damage per hit is found by dividing DPS by APS and the three multipliers.
             ' Example: DPS 10000, APS 2, ATT 100, CR 50, CD 100, SK 0 gives a factor of 2 × 1.5 ×
             ' 1 = 3, so DPH = 10000 / (2 × 3) = 1666.67.
-            Dim caltem13 As Double
+            Dim ori_multiplier As Double
             '原始状态下的DPH计算
-            caltem13 = (1 + Form1Main.Ori_ATT_V / 100) * (1 + Form1Main.Ori_CR_V / 100 * Form1Main.Ori_CD_V / 100) * (1 + Form1Main.Ori_SK_V / 100)
+            ori_multiplier = (1 + Form1Main.Ori_ATT_V / 100) * (1 + Form1Main.Ori_CR_V / 100 * Form1Main.Ori_CD_V / 100) * (1 + Form1Main.Ori_SK_V / 100)
 
             '将结果赋值于dph_rough和Ori_DPH
-            dph_rough = Form1Main.Ori_DPS_V / (Form1Main.Ori_APS_V * caltem13)
+            dph_rough = Form1Main.Ori_DPS_V / (Form1Main.Ori_APS_V * ori_multiplier)
             Form1Main.Ori_DPH.Text = Format(dph_rough, "#.##")
         Else
             ' An APS of 0 would divide by zero, so DPH falls back to 0.
@@ -91,7 +91,6 @@ Module Mod1Calculations
     ''' 计算切换Combo后的新DPH
     ''' </summary>
     Public Sub New_Cal_1()
-        Dim dph_n As Double = 0
 
         '判断DPH是否为空，初始为空
         If Form1Main.Ori_DPH.Text = "" Then
@@ -138,7 +137,6 @@ Module Mod1Calculations
         '计算新的伤害提高
         '应用技能，技能无加成的计算，直接输入
         If Form1Main.menu_skill_hp.Checked = True Then
-            Dim temp_Ori_att As Double
             ' Reset to 1 on every call so that ticking a skill and recalculating does not stack
             ' its bonus twice. Bonuses are summed, not multiplied: 0.2 + 0.15 gives 1.35.
             cal_new_sk_dmg = 1
@@ -289,7 +287,6 @@ Module Mod1Calculations
     ''' </summary>
     Public Sub update_Ori()
         Dim chk_wp_type  As Object               '检查武器类型跟旧武器并非一致
-        Dim chk_wp_type1 As Object               '检查武器类型跟新武器一致
 
         '更新原始数值
         If (IsNumeric((Form1Main.Ori_CD.Text)) And IsNumeric((Form1Main.Ori_CR.Text)) And IsNumeric((Form1Main.Ori_DPH.Text)) And IsNumeric((Form1Main.Ori_ATT.Text)) And IsNumeric((Form1Main.Ori_APS.Text))) Then
@@ -424,15 +421,15 @@ Module Mod1Calculations
     ''' </summary>
     Public Sub Inc_Cal()
         If IsNumeric(Form1Main.Ori_CD_V) And IsNumeric(Form1Main.Ori_CR_V) And IsNumeric(Form1Main.Ori_DPH.Text) And IsNumeric(Form1Main.Ori_ATT_V) And IsNumeric(Form1Main.Ori_APS_V) And IsNumeric(Form1Main.Ori_DPS_V) Then
-            Dim Cal_Inc_AS, Cal_Inc_ATT, Cal_Inc_cd, Cal_Inc_CR, Cal_Inc_DPH, old_old_APS_V As Double
+            Dim Cal_Inc_AS, Cal_Inc_ATT, Cal_Inc_cd, Cal_Inc_CR, Cal_Inc_DPH, Cal_Inc_wp_APS As Double
             '计算戒指相关
             '攻速
             If Form3Increment.Inc_wp_APS.Text = "" Then
-                old_old_APS_V = 0
+                Cal_Inc_wp_APS = 0
             Else
                 ' Extra DPS from the given percent of attack speed is DPS / APS × weapon APS / 100
                 ' × percent. Example: 10000 / 2 × 1.5 / 100 × 1 = 75.
-                old_old_APS_V = Form3Increment.Inc_wp_APS.Text
+                Cal_Inc_wp_APS = Form3Increment.Inc_wp_APS.Text
             End If
 
             ' The default is written back to the box so the user sees the value that was used.
@@ -446,7 +443,7 @@ Module Mod1Calculations
 
             ''DPS×攻速的百分比÷自带攻速=增加的DPS
             ''用攻速来计算DPS量
-            Form3Increment.EH_APS.Text = Format((Form1Main.Ori_DPS_V / Form1Main.Ori_APS_V * old_old_APS_V / 100 * Cal_Inc_AS), "#.##")
+            Form3Increment.EH_APS.Text = Format((Form1Main.Ori_DPS_V / Form1Main.Ori_APS_V * Cal_Inc_wp_APS / 100 * Cal_Inc_AS), "#.##")
 
             '攻击强度
             If Form3Increment.Inc_ATT.Text = "" Then
@@ -501,7 +498,7 @@ Module Mod1Calculations
     ''' Other data的计算
     ''' </summary>
     Public Sub OtherData_Cal()
-        Dim OD_ex_dps_n, OD_exp_dsp_n, hitx_n, OD_hitx_m, OD_ex_dps_m As Double
+        Dim OD_ex_dps_n, OD_exp_dps_n, hitx_n, OD_hitx_m, OD_ex_dps_m As Double
         ' The checked branch uses the original stats. The other branch uses the skill-applied
         ' values from update_Ori, which stay 0 until update_Ori has run.
         If Form1Main.menu_skill_hi.Checked = True Then
@@ -512,20 +509,20 @@ Module Mod1Calculations
             hitx_n = Form7OtherData.x_sec * Form1Main.Ori_APS_V * Form1Main.Ori_CR_V / 100
             ' Expected crits = seconds × APS × CR/100, and Int drops partial hits. Example: 10 s,
             ' APS 2, CR 50 gives 10 crit hits and 20 − 10 = 10 normal hits.
-            OD_exp_dsp_n = OD_ex_dps_n * Int(hitx_n) + Int(Form7OtherData.x_sec * Form1Main.Ori_APS_V - Int(hitx_n)) * (dph_rough) * (1 + Form1Main.Ori_SK_V / 100) * (1 + Form1Main.Ori_ATT_V / 100)
+            OD_exp_dps_n = OD_ex_dps_n * Int(hitx_n) + Int(Form7OtherData.x_sec * Form1Main.Ori_APS_V - Int(hitx_n)) * (dph_rough) * (1 + Form1Main.Ori_SK_V / 100) * (1 + Form1Main.Ori_ATT_V / 100)
 
         Else
             'mk点数伤害 CAL_NEW_DPH已乘过1+cd，加入的伤害
             'DEX伤害，应用技能后--------------------
             OD_ex_dps_n = dph_rough * (1 + cal_new_sk_ocd / 100) * cal_new_sk_odmg * (1 + cal_new_sk_oatt / 100)
             hitx_n = Form7OtherData.x_sec * cal_new_sk_oaps * cal_new_sk_ocr / 100
-            OD_exp_dsp_n = OD_ex_dps_n * Int(hitx_n) + Int(Form7OtherData.x_sec * cal_new_sk_oaps - Int(hitx_n)) * Val(Form1Main.EH_DPH.Text) * (1 + cal_new_sk_oatt / 100)
+            OD_exp_dps_n = OD_ex_dps_n * Int(hitx_n) + Int(Form7OtherData.x_sec * cal_new_sk_oaps - Int(hitx_n)) * Val(Form1Main.EH_DPH.Text) * (1 + cal_new_sk_oatt / 100)
         End If
 
         'DEX伤害，原始版本----------------------
         Form7OtherData.Label4.Text = Format(OD_ex_dps_n / 10000, "#.#####")
         Form7OtherData.Label5.Text = Format(hitx_n, "#.##")
-        Form7OtherData.Label11.Text = Format(OD_exp_dsp_n / 10000, "#.#####")
+        Form7OtherData.Label11.Text = Format(OD_exp_dps_n / 10000, "#.#####")
 
         If IsNumeric(cal_new_dph) Then
             ' Same crit/normal split, using the values New_Cal_1 last produced for the new item.
