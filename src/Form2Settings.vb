@@ -1,6 +1,5 @@
 Imports System.IO
 Partial Public Class Form2Settings
-    Dim settings_final_save
     Private setting_char_type As String
     Public setting_rdpath_context As String
     ''' <summary>
@@ -19,7 +18,7 @@ Partial Public Class Form2Settings
     ''' </summary>
     Private Sub setting_confirm_Click(sender As System.Object, e As System.EventArgs) Handles setting_confirm.Click
         Dim sys_setting As StreamWriter
-        Dim setting_path_hi As Boolean = False
+        Dim setting_skill_hi As Boolean = False
         Dim setting_cb_path_checked As Boolean = False
         Dim setting_cb_rdpath_checked As Boolean = False
 
@@ -27,10 +26,10 @@ Partial Public Class Form2Settings
         ' input falls back to direct selection.
         If setting_hi.Checked = True Then
             Form1Main.menu_skill_hi.Checked = True
-            setting_path_hi = True
+            setting_skill_hi = True
         Else
             Form1Main.menu_skill_hp.Checked = True
-            setting_path_hi = False
+            setting_skill_hi = False
         End If
 
         If setting_cb_path.Checked = True Then
@@ -57,7 +56,7 @@ Partial Public Class Form2Settings
                           "Address=%" + Form1Main.setting_path_context + "%" + Environment.NewLine + _
                           "Load_settings_on_startup=%" + Convert.ToString(setting_cb_rdpath_checked) + "%" + Environment.NewLine + _
                           "Address=%" + setting_rdpath_context + "%" + Environment.NewLine + _
-                          "Skill_multiplier_hand_input=%" + Convert.ToString(setting_path_hi) + "%" + Environment.NewLine + _
+                          "Skill_multiplier_hand_input=%" + Convert.ToString(setting_skill_hi) + "%" + Environment.NewLine + _
                           "Default_charactor_class=%" + setting_char_type + "%")
         'close file
         sys_setting.Close()
@@ -181,7 +180,7 @@ Partial Public Class Form2Settings
         Dim setting_file_filter_select As OpenFileDialog
         Dim setting_file_filter_result As String
         Dim ver_check_file_stream_reader As StreamReader
-        Dim ver_check_file_contant As String
+        Dim ver_check_file_content As String
 ' This repeats until the user cancels or picks a file whose first six characters match the
 ' expected header.
 RST_SET:
@@ -193,11 +192,11 @@ RST_SET:
             'None'
         Else
             ver_check_file_stream_reader = New StreamReader(setting_file_filter_select.FileName)
-            ver_check_file_contant = ver_check_file_stream_reader.ReadToEnd()
+            ver_check_file_content = ver_check_file_stream_reader.ReadToEnd()
             ver_check_file_stream_reader.Close()
             ' Mid is 1-based. A file shorter than six characters returns whole and fails the
             ' check.
-            setting_file_filter_result = Mid(ver_check_file_contant, 1, 6)
+            setting_file_filter_result = Mid(ver_check_file_content, 1, 6)
             If setting_file_filter_result = " 原DPS=" Then
                 setting_rdpath.Text = setting_file_filter_select.FileName
             Else
