@@ -14,11 +14,11 @@ Partial Friend Class Form1Main
     Public old_dmg1_v, old_dmg2_v, old_aps_v, old_aps1_v, old_as_v, old_cr_v, old_cd_v, old_att_v As Double
     Public Ori_DPS_V, Ori_ATT_V, Ori_SK_V, Ori_APS_V, Ori_CR_V, Ori_CD_V As Double
     ''' <summary>
-    ''' Weapon types are the captions of the chosen radio buttons; trigger1 records which menu path
-    ''' opened Form5DualWeapon (see Menu_func_dualwp_Click).
+    ''' Weapon types are the captions of the chosen radio buttons; dualwp_opened_from records which
+    ''' menu path opened Form5DualWeapon (see Menu_func_dualwp_Click).
     ''' </summary>
     Public old_wp_type, new_wp_type, char_type, item_type As String
-    Public trigger1 As Integer
+    Public dualwp_opened_from As Integer
     Public msg_onstartup_trigger As Double
     ''' <summary>
     ''' Attack speed % of the rest of the gear, set by Form6DualQuestDialog. 1000 stands for "not

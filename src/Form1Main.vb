@@ -164,10 +164,10 @@ Partial Friend Class Form1Main
             End If
 
             ' A profile loaded here overrides the skill choice restored from piece 9 just above.
-            Dim ch_saved_itemtype As String = sys_values(7)
+            Dim ch_saved_profile As String = sys_values(7)
             If CBool(sys_values(5)) = True Then
-                If ch_saved_itemtype <> Nothing Then
-                    Dim sr As StreamReader = New StreamReader(ch_saved_itemtype)
+                If ch_saved_profile <> Nothing Then
+                    Dim sr As StreamReader = New StreamReader(ch_saved_profile)
                     Dim chars As String = sr.ReadToEnd()
                     sr.Close()
                     menu_skill_hi.Checked = Convert.ToBoolean(Split(chars, "技能选择>手动输入= (true/false) ")(1))
@@ -198,26 +198,20 @@ Partial Friend Class Form1Main
         Form3Increment.Show()
     End Sub
     Private Sub Menu_func_dualwp_Click(sender As Object, e As EventArgs) Handles menu_func_dualwp.Click
-        Dim AA As MsgBoxResult
-        Dim BB, DD As String
-        Dim CC As MsgBoxStyle
-        BB = "现有武器是否为双持？"
         ' DefaultButton2 makes "No" the default, which leads to the single-weapon path.
-        CC = MsgBoxStyle.YesNo Or MsgBoxStyle.Information Or MsgBoxStyle.DefaultButton2
-        DD = "确认"
-        AA = MsgBox(BB, CC, DD)
-        ' trigger1 records which path opened the follow-up form: 0 after "Yes", 1 after "No", and
-        ' 2 from Menu_func_1to2_Click.
-        If AA = MsgBoxResult.Yes Then
-            trigger1 = 0
+        Dim answer As MsgBoxResult = MsgBox("现有武器是否为双持？", MsgBoxStyle.YesNo Or MsgBoxStyle.Information Or MsgBoxStyle.DefaultButton2, "确认")
+        ' dualwp_opened_from records which path opened the follow-up form: 0 after "Yes", 1 after
+        ' "No", and 2 from Menu_func_1to2_Click.
+        If answer = MsgBoxResult.Yes Then
+            dualwp_opened_from = 0
             Form6DualQuestDialog.Show()
         Else
-            trigger1 = 1
+            dualwp_opened_from = 1
             Form5DualWeapon.Show()
         End If
     End Sub
     Private Sub Menu_func_1to2_Click(sender As Object, e As EventArgs) Handles menu_func_1to2.Click
-        trigger1 = 2
+        dualwp_opened_from = 2
         Form5DualWeapon.Show()
     End Sub
 
@@ -313,11 +307,11 @@ Partial Friend Class Form1Main
     RadioButton1.CheckedChanged, RadioButton8.CheckedChanged,
     RadioButton9.CheckedChanged, RadioButton10.CheckedChanged, RadioButton5.CheckedChanged,
     RadioButton4.CheckedChanged, RadioButton3.CheckedChanged, RadioButton2.CheckedChanged
-        Dim OWPindx As System.Windows.Forms.RadioButton = DirectCast(sender, System.Windows.Forms.RadioButton)
+        Dim OWPbutton As System.Windows.Forms.RadioButton = DirectCast(sender, System.Windows.Forms.RadioButton)
         ' Switching radio buttons raises CheckedChanged on both the one turned off and the one
         ' turned on. Acting only on the checked one runs the recalculation once per switch.
-        If OWPindx.Checked = True Then
-            old_wp_type = OWPindx.Text
+        If OWPbutton.Checked = True Then
+            old_wp_type = OWPbutton.Text
             New_Cal_1()
             update_Ori()
         End If
@@ -325,9 +319,9 @@ Partial Friend Class Form1Main
     Private Sub DH_NWP_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton75.CheckedChanged, _
     RadioButton61.CheckedChanged, RadioButton62.CheckedChanged, RadioButton76.CheckedChanged, RadioButton77.CheckedChanged,
     RadioButton78.CheckedChanged, RadioButton79.CheckedChanged, RadioButton80.CheckedChanged, RadioButton81.CheckedChanged
-        Dim NWPindx As System.Windows.Forms.RadioButton = DirectCast(sender, System.Windows.Forms.RadioButton)
-        If NWPindx.Checked = True Then
-            new_wp_type = NWPindx.Text
+        Dim NWPbutton As System.Windows.Forms.RadioButton = DirectCast(sender, System.Windows.Forms.RadioButton)
+        If NWPbutton.Checked = True Then
+            new_wp_type = NWPbutton.Text
             New_Cal_1()
             update_Ori()
         End If

@@ -17,13 +17,13 @@ Partial Public Class Form5DualWeapon
     Public Sub TwoToTwo_Cal()
         ' This combination is not computed here. The message only points to the main window, and
         ' no results change.
-        MsgBox("请于 [主窗体]—[武器面板] 中计算 [双手武器]—[双手武器]", 16, "出错啦！")
+        MsgBox("请于 [主窗体]—[武器面板] 中计算 [双手武器]—[双手武器]", MsgBoxStyle.Critical, "出错啦！")
     End Sub
 
     '情况二：单手武器+副手武器(弓/弩+箭袋)；单手武器+副手武器；
     '情况三：单手武器+副手武器（非弓/弩+箭袋）；双手武器
     Public Sub WpAsToWpAs_Cal()
-        MsgBox("请于 [主窗体]—[武器面板] 中计算 [单手武器]—[单手武器]。 [副手] 于 [非武器面板]", 16, "出错啦！")
+        MsgBox("请于 [主窗体]—[武器面板] 中计算 [单手武器]—[单手武器]。 [副手] 于 [非武器面板]", MsgBoxStyle.Critical, "出错啦！")
     End Sub
 
     '情况四：单手武器+副手武器(弓/弩+箭袋)；双手武器；
@@ -385,12 +385,12 @@ Partial Public Class Form5DualWeapon
     End Sub
 
     Private Sub Form5DualWeapon_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        ' trigger1 chooses the defaults. With 0, old dual wield is enabled and selected. With 1,
-        ' old dual wield is disabled and two-handed is selected. With 2, old dual wield is
-        ' disabled and the form starts on two-handed to one-hand plus off-hand. Any other value
-        ' leaves the designer defaults.
-        If (Form1Main.trigger1 = 0 Or Form1Main.trigger1 = 1) Then  '若于双手武器面板 & 非武器面板操作
-            If Form1Main.trigger1 = 0 Then
+        ' dualwp_opened_from chooses the defaults. With 0, old dual wield is enabled and
+        ' selected. With 1, old dual wield is disabled and two-handed is selected. With 2, old
+        ' dual wield is disabled and the form starts on two-handed to one-hand plus off-hand.
+        ' Any other value leaves the designer defaults.
+        If (Form1Main.dualwp_opened_from = 0 Or Form1Main.dualwp_opened_from = 1) Then  '若于双手武器面板 & 非武器面板操作
+            If Form1Main.dualwp_opened_from = 0 Then
                 RadioButton3.Enabled = True '启动双持
                 RadioButton3.Checked = True
             Else
@@ -405,7 +405,7 @@ Partial Public Class Form5DualWeapon
             RadioButton5.Enabled = True '启动单手武器+副手
             ' With both 0 and 1 the new gear starts on dual wield.
             RadioButton6.Checked = True
-        ElseIf Form1Main.trigger1 = 2 Then
+        ElseIf Form1Main.dualwp_opened_from = 2 Then
             RadioButton3.Enabled = False '关闭双持
             RadioButton6.Enabled = True '启动双持
             RadioButton1.Enabled = True '启动双手武器
@@ -460,8 +460,8 @@ Partial Public Class Form5DualWeapon
     End Sub
 
     Private Sub Butt_cal_Click(sender As System.Object, e As System.EventArgs) Handles Butt_cal.Click
-        Dim trigger_AS As Double
-        trigger_AS = 0
+        Dim cal_ready As Double
+        cal_ready = 0
         If IsNumeric(Form1Main.other_as_4dual) And Form1Main.other_as_4dual <> 1000 Then 'If other attack speed is numeric and <> 1000
             ' Turns the main window's percentage into a multiplier, so 20 becomes 1.2. When the
             ' value is 1000 or not numeric, ori_item_as keeps the value from an earlier click, or
@@ -474,7 +474,7 @@ Partial Public Class Form5DualWeapon
         If Form1Main.DH_SK2.Checked = True Or Form1Main.BB_SK4.Checked = True Then
             If Form1Main.old_wp_type <> "" Then '若旧武器 选取
                 If Form1Main.new_wp_type <> "" Then '若新武器 选取
-                    trigger_AS = 1
+                    cal_ready = 1
                 Else
                     MsgBox("请在主面板选取 [新武器](主手) 类型")
                 End If
@@ -482,11 +482,11 @@ Partial Public Class Form5DualWeapon
                 MsgBox("请在主面板选取 [原武器](主手) 和 [新武器](主手) 类型")
             End If
         Else
-            trigger_AS = 1
+            cal_ready = 1
         End If
 
 
-        If trigger_AS = 1 Then
+        If cal_ready = 1 Then
             ' Buttons 1 to 3 sit in GroupBox5 and buttons 4 to 6 sit in GroupBox6. Each group
             ' allows one choice, so at most one routine below runs.
             If RadioButton1.Checked = True And RadioButton4.Checked = True Then

@@ -35,7 +35,7 @@ Public Class FormsTests
     Public Sub DualToDualAfterYesWithoutSkillMode()
         Form1Main.menu_skill_hi.PerformClick()
         EnterStats()
-        Form1Main.trigger1 = 0
+        Form1Main.dualwp_opened_from = 0
         Form6DualQuestDialog.Show()
         Form6DualQuestDialog.Other_AS.Text = "20"
         Form6DualQuestDialog.Button1.PerformClick()
