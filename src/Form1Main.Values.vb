@@ -29,6 +29,13 @@ Partial Friend Class Form1Main
     Public setting_path_context As String
 
     ''' <summary>
+    ''' Index of the item tab of the class shown in Tab_Char_Select: 0 is 武器, 1 is 非武器.
+    ''' </summary>
+    Friend Function ShownItemTabIndex() As Integer
+        Return Choose(Tab_Char_Select.SelectedIndex + 1, Tab_DH_Item, Tab_BB_item, Tab_MK_Item, Tab_WD_Item, Tab_WZ_Item).SelectedIndex
+    End Function
+
+    ''' <summary>
     ''' Unchecks every skill check box under ctrl, the form itself when called with Me.
     ''' </summary>
     Friend Sub ClearSkillCheck(ByVal ctrl As Control)

@@ -102,8 +102,7 @@ Module Mod1Calculations
 
         '判断APS是否存在攻速加成，由于口袋被动能加攻速故按计算比例加入。
         '为啥这么算？wiki脑残，怎么可能用有加成的值/100%获出基础值？150→0.02 which?
-        Select Case Choose(Form1Main.Tab_Char_Select.SelectedIndex + 1, Form1Main.Tab_DH_Item, Form1Main.Tab_BB_item, Form1Main.Tab_MK_Item, Form1Main.Tab_WD_Item, Form1Main.Tab_WZ_Item).SelectedIndex
-            ' The item tab of the class shown in Tab_Char_Select decides: 0 is 武器, 1 is 非武器.
+        Select Case Form1Main.ShownItemTabIndex()
             Case 0
                 If (Form1Main.old_aps_v <> 0) And (Form1Main.new_aps_v <> 0) Then
                     ' The original APS is scaled by the ratio of new to old weapon speed. Example:
@@ -299,7 +298,7 @@ Module Mod1Calculations
 
             '检查使用的武器类型
             '相同武器
-            Select Case Choose(Form1Main.Tab_Char_Select.SelectedIndex + 1, Form1Main.Tab_DH_Item, Form1Main.Tab_BB_item, Form1Main.Tab_MK_Item, Form1Main.Tab_WD_Item, Form1Main.Tab_WZ_Item).SelectedIndex
+            Select Case Form1Main.ShownItemTabIndex()
                 ' Both cases take the old weapon type, because these figures describe the current
                 ' gear. New_Cal_1 uses new_wp_type instead. Any other index leaves chk_wp_type as
                 ' Nothing, which matches no weapon case.
